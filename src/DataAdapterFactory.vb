@@ -1,0 +1,3 @@
+Public Class DataAdapterFactory
+	Public Shared Provider As DataAdapterFactory = New DataAdapterFactory()
+End Class
