@@ -8,7 +8,7 @@ Namespace Global.Deklarit.Configuration
 		MustOverride ReadOnly Property EnterpriseLibraryConfigurationSource As Object
 		MustOverride ReadOnly Property DataAdapterFactory As Object
 		MustOverride Function GetDeklaritTransaction() As Data.IDeklaritTransaction
-		MustOverride Function GetDeklaritTransaction(isolationLevel As IsolationLevel) As Data.IDeklaritTransaction
+		MustOverride Function GetDeklaritTransaction(ByVal isolationLevel As IsolationLevel) As Data.IDeklaritTransaction
 	End Class
 End Namespace
 
