@@ -4,11 +4,11 @@ Namespace Global.Deklarit.Configuration
 	End Interface
 
 	Public MustInherit Class BusinessFrameworkContextBase
-		MustOverride ReadOnly Property DeklaritConfiguration As IDeklaritConfiguration
-		MustOverride ReadOnly Property EnterpriseLibraryConfigurationSource As Object
-		MustOverride ReadOnly Property DataAdapterFactory As Object
-		MustOverride Function GetDeklaritTransaction() As Data.IDeklaritTransaction
-		MustOverride Function GetDeklaritTransaction(ByVal isolationLevel As IsolationLevel) As Data.IDeklaritTransaction
+		Public MustOverride ReadOnly Property DeklaritConfiguration() As IDeklaritConfiguration
+		Public MustOverride ReadOnly Property EnterpriseLibraryConfigurationSource() As Object
+		Public MustOverride ReadOnly Property DataAdapterFactory() As Object
+		Public MustOverride Function GetDeklaritTransaction() As Data.IDeklaritTransaction
+		Public MustOverride Function GetDeklaritTransaction(ByVal isolationLevel As IsolationLevel) As Data.IDeklaritTransaction
 	End Class
 End Namespace
 
